@@ -220,6 +220,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
+        Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.COMPortToolStripMenuItem, Me.OperaceToolStripMenuItem, Me.PollTestToolStripMenuItem, Me.ModeToolStripMenuItem, Me.StepToolStripMenuItem, Me.BandToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
