@@ -18,7 +18,7 @@ Public Class RadioJobTests
 
     Function LastFrame() As String
         SyncLock radio.Frames
-            Return String.Join(" ", radio.Frames.Last().Select(Function(x) x.ToString("X2")))
+            Return CivRadio.Radio.Hex(radio.Frames.Last())
         End SyncLock
     End Function
 
