@@ -34,7 +34,7 @@ Public Class Form1
         If a_string.Length = 5 Then a_string = "0000" + a_string
         If a_string.Length = 4 Then a_string = "00000" + a_string
         If a_string.Length = 3 Then a_string = "000000" + a_string
-        If a_string.Length < 3 Then Me.Text = "zadej frekvenci od 100 kHz do 999 MHz"
+        If a_string.Length < 3 Then Me.Text = "zadej frekvenci od 100 kHz do 999 MHz" : Exit Sub
         ' Koder packs the nine digits as BCD, two per byte, least significant pair first. a(6)
         ' holds the 10 Hz and 1 Hz digits, and a(10) holds only the top digit. Example: 145550000
         ' gives a(6)=0, a(7)=0, a(8)=&H55 (85), a(9)=&H45 (69) and a(10)=1. No digit exceeds 9, so
@@ -136,6 +136,7 @@ Public Class Form1
         ' Command 5 sets the frequency. Koder fills a(6)..a(10), and a(11) ends the frame.
         a(5) = 5
         Koder()
+        If a_string.Length < 3 Then Exit Sub
         a(11) = 253
         Serial_11()
 
@@ -202,46 +203,55 @@ Public Class Form1
     End Sub
 
     Private Sub COM3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM3ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM3"
         SerialPort1.BaudRate = 9600
     End Sub
 
     Private Sub COM4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM4ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM4"
         SerialPort1.BaudRate = 9600
     End Sub
 
     Private Sub COM5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM5ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM5"
         SerialPort1.BaudRate = 9600
     End Sub
 
     Private Sub COM6ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM6ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM6"
         SerialPort1.BaudRate = 9600
     End Sub
 
     Private Sub COM7ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM7ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM7"
         SerialPort1.BaudRate = 9600
     End Sub
 
     Private Sub COM11ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM11ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM11"
         SerialPort1.BaudRate = 57600
     End Sub
 
     Private Sub COM12ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM12ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM12"
         SerialPort1.BaudRate = 57600
     End Sub
 
     Private Sub COM13ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM13ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM13"
         SerialPort1.BaudRate = 57600
     End Sub
 
     Private Sub COM14ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COM14ToolStripMenuItem.Click
+        SerialPort1.Close()
         SerialPort1.PortName = "COM14"
         SerialPort1.BaudRate = 57600
     End Sub

@@ -63,9 +63,12 @@ Public Class RadioJobTests
         Assert.Equal(999999999, radio.Frequency)
 
         form.NumericUpDown1.Value = 99
-        Assert.Throws(Of ArgumentOutOfRangeException)(Sub() form.FSetToolStripMenuItem.PerformClick())
+        form.FSetToolStripMenuItem.PerformClick()
         Assert.Equal("zadej frekvenci od 100 kHz do 999 MHz", form.Text)
         Assert.Equal(2, radio.Frames.Count)
+        form.NumericUpDown1.Value = 7050000
+        form.FSetToolStripMenuItem.PerformClick()
+        Assert.Equal(7050000, radio.Frequency)
     End Sub
 
     <Fact>
@@ -116,6 +119,8 @@ Public Class RadioJobTests
     <Fact>
     Sub ComPortMenuSetsThePortTheJobsUse()
         Dim form = StartProgram()
+        form.Button1.PerformClick()
+        Assert.Equal("145.500 000 MHz", form.TextBox1.Text)
         Dim ports = {"COM3", "COM4", "COM5", "COM6", "COM7", "COM11", "COM12", "COM13", "COM14"}
         For i = 0 To ports.Length - 1
             form.COMPortToolStripMenuItem.DropDownItems(i).PerformClick()
@@ -132,7 +137,7 @@ Public Class RadioJobTests
             form.Button1.PerformClick()
             Assert.Equal("050.313 000 MHz", form.TextBox1.Text)
             Assert.Single(other.Frames)
-            Assert.Empty(radio.Frames)
+            Assert.Single(radio.Frames)
         End Using
     End Sub
 
