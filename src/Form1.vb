@@ -91,13 +91,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sends seven bytes: head, command, one sub-command byte and the end marker. The reply is read
-    ''' into b but not shown or decoded.
+    ''' Sends seven bytes: head, command, one sub-command byte and the end marker, or as many as the
+    ''' caller's frame has. The reply is read into b but not shown or decoded.
     ''' </summary>
-    Sub Serial_7()
+    Sub Serial_7(Optional count As Integer = 7)
         SerialPort1.Close()
         SerialPort1.Open()
-        SerialPort1.Write(a, 1, 7)
+        SerialPort1.Write(a, 1, count)
         Threading.Thread.Sleep(100)
         For i = 1 To 24
             If SerialPort1.BytesToRead > 0 Then
@@ -158,7 +158,7 @@ Public Class Form1
         ' 251 (&HFB) is the CI-V OK message code.
         a(5) = 251
         a(6) = 253
-        Serial_7()
+        Serial_7(6)
     End Sub
     Sub Prijate_bajty()
         ' NumericUpDown2 allows 0 to 32, so offset + 4 stays within b(36). Bytes past b(24) are
