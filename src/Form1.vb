@@ -55,11 +55,11 @@ Public Class Form1
     ''' 0–255 range the spinners allow.
     ''' </summary>
     Sub Numeric_set()
-        NumericUpDown13.Value = CInt(b(offset))
-        NumericUpDown14.Value = CInt(b(offset + 1))
-        NumericUpDown15.Value = CInt(b(offset + 2))
-        NumericUpDown16.Value = CInt(b(offset + 3))
-        NumericUpDown17.Value = CInt(b(offset + 4))
+        NumericUpDown13.Value = b(offset)
+        NumericUpDown14.Value = b(offset + 1)
+        NumericUpDown15.Value = b(offset + 2)
+        NumericUpDown16.Value = b(offset + 3)
+        NumericUpDown17.Value = b(offset + 4)
 
 
     End Sub
