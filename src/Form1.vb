@@ -266,7 +266,7 @@ Public Class Form1
     End Sub
 
     Private Sub PortToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PortToolStripMenuItem.Click
-        Me.Text = "Port: " + SerialPort1.PortName.ToString + ", Baud: " + SerialPort1.BaudRate.ToString
+        Me.Text = "Port: " + SerialPort1.PortName + ", Baud: " + SerialPort1.BaudRate.ToString
 
     End Sub
 
